@@ -1,0 +1,3 @@
+Public Class ClassFile
+
+End Class

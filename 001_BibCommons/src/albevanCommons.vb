@@ -1,0 +1,3 @@
+Public Class albevanCommons
+
+End Class
