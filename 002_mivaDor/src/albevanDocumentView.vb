@@ -64,4 +64,12 @@ Partial Public Class albevanDocumentView
             Me.DocView.Navigate(value)
         End Set
     End Property
+
+    Private Sub btnEmailMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEmailMode.Click
+        RaiseEvent onModeEmailClick()
+    End Sub
+
+    Private Sub btnFullScreen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFullScreen.Click
+        RaiseEvent onMaximize()
+    End Sub
 End Class

@@ -1,0 +1,4 @@
+Public Class albevanLabel
+    Inherits System.Windows.Forms.Label
+
+End Class
