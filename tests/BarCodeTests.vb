@@ -32,17 +32,12 @@ Public Class BarCodeTests
     Public Sub CharacterOutsideTheTableShowsTheMessageAndKeepsTheValue()
         Dim code As New albevanBarCode
         code.barCode = "A"
-        Dim closer As New Timer With {.Interval = 200}
         Dim shown As String = Nothing
-        AddHandler closer.Tick, Sub()
-                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        shown = open.Text
-                                        open.Close()
-                                    Next
-                                End Sub
-        closer.Start()
+        WhenShown(Of Form)(Sub(box)
+                               shown = box.Text
+                               box.Close()
+                           End Sub)
         code.barCode = "Ab"
-        closer.Stop()
 
         Assert.Equal("Invalid characters", shown)
         Assert.Equal(StartA & "10100011000" & StopBar, code.barCode)

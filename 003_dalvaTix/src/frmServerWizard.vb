@@ -5,4 +5,12 @@ Imports mivaDor.ALBEVAN_APP_SETTINGS
 ''' </summary>
 Public Class frmServerWizard
 
+    Private Sub btnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApply.Click
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.DialogResult = DialogResult.Cancel
+    End Sub
+
 End Class
