@@ -248,7 +248,9 @@ Partial Class frmCreateProducts
         Me.panelFooter.ResumeLayout(False)
         Me.panelMain.ResumeLayout(False)
         Me.grpDescription.ResumeLayout(False)
+        Me.grpDescription.PerformLayout()
         Me.grpGeneralInfo.ResumeLayout(False)
+        Me.grpGeneralInfo.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub

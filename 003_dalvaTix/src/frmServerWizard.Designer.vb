@@ -128,6 +128,7 @@ Partial Class frmServerWizard
         Me.panelFooter.ResumeLayout(False)
         Me.panelMain.ResumeLayout(False)
         Me.panelQuestion1.ResumeLayout(False)
+        Me.panelQuestion1.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
