@@ -7,6 +7,7 @@ Module Program
         Dim barCode As New BibCommons.albevanBarCode
         barCode.font = New Font(FontFamily.GenericSansSerif, 12)
         barCode.barCode = args(0)
+        If barCode.barCode Is Nothing Then Return
 
         Console.WriteLine(barCode.barCode)
         barCode.vp_ImageRenderBitmap.Save(args(1), Imaging.ImageFormat.Png)
