@@ -20,7 +20,7 @@ Public Class ClassMp3
 	''' at least uReturnLength characters.
 	''' </summary>
 	<DllImport("winmm.dll", EntryPoint:="mciSendStringA", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
-	 Private Shared Function mciSendString(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpstrCommand As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpstrReturnString As String, ByVal uReturnLength As Long, ByVal hwndCallback As Long) As Long
+	 Private Shared Function mciSendString(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpstrCommand As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
 	End Function
 #End Region
 
@@ -28,7 +28,7 @@ Public Class ClassMp3
 	''' The short path is written into lpszShortPath, which must already hold cchBuffer characters.
 	''' </summary>
 	<DllImport("kernel32", EntryPoint:="GetShortPathNameA", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
-	 Private Shared Function GetShortPathName(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszLongPath As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszShortPath As String, ByVal cchBuffer As Long) As Long
+	 Private Shared Function GetShortPathName(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszLongPath As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszShortPath As String, ByVal cchBuffer As Integer) As Integer
 	End Function
 
 End Class
