@@ -41,6 +41,13 @@ Public Class MainFormTests
             Assert.Equal("package bytes", File.ReadAllText(saved))
             Assert.Empty(Application.OpenForms.OfType(Of frmWaitDialog))
 
+            ' A download that fails is reported in the status line.
+            File.Delete(source)
+            main.btnInstall.PerformClick()
+            PumpUntil(Function() main.lblStatus.Text = "Pack was not downloaded.")
+            Assert.DoesNotContain(saved, main.lblStatusDetails.Text)
+            Assert.Empty(Application.OpenForms.OfType(Of frmWaitDialog))
+
             ClickLink(main.lblRemoveSelected)
             Assert.Empty(main.lsvProducts.Items)
 

@@ -17,6 +17,8 @@ Public Class WaitDialogTests
             PumpUntil(Function() completed)
 
             Assert.Equal("package bytes", File.ReadAllText(Path.Combine(mivaDor.ALBEVAN_ROOT, "products", "pack.zip")))
+            ' Closed as frmMain closes it; End Using then disposes it a second time.
+            dialog.Close()
         End Using
     End Sub
 

@@ -70,6 +70,11 @@ Partial Public Class frmMain
                                                     Me.lblStatus.Text = product.name & " was downloaded."
                                                     Me.lblStatusDetails.Text = "Saved to " & IO.Path.Combine(albevanProducts.Local_Folder, product.localZipfile)
                                                 End Sub
+        AddHandler waitDialog.DowloadFailed, Sub(reason As Exception)
+                                                 waitDialog.Close()
+                                                 Me.lblStatus.Text = product.name & " was not downloaded."
+                                                 Me.lblStatusDetails.Text = reason.Message
+                                             End Sub
         waitDialog.startDownloadBG(product)
     End Sub
 

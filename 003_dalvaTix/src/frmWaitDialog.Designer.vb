@@ -4,11 +4,11 @@ Partial Class frmWaitDialog
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Me.Timer1.Stop()
-        Me.Timer1.Dispose()
+        Me.Timer1?.Stop()
+        Me.Timer1?.Dispose()
         Me.Timer1 = Nothing
 
-        Me.WebClient1.Dispose()
+        Me.WebClient1?.Dispose()
         Me.WebClient1 = Nothing
 
         If disposing Then

@@ -13,6 +13,7 @@ Public Class frmWaitDialog
 #Region "Download Part"
     Dim padDowloadCounter As Integer
     Public Event DowloadCompleted()
+    Public Event DowloadFailed(ByVal reason As Exception)
 
     ''' <summary>
     ''' Start download the file from web
@@ -58,10 +59,11 @@ Public Class frmWaitDialog
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
         ' Stop the timer for every outcome: success, error or cancel.
         Timer1.Stop()
-        ' On error the dialog hides without raising DowloadCompleted. On cancel it neither hides
-        ' nor raises.
+        ' On error the dialog hides and raises DowloadFailed with the error. On cancel it neither
+        ' hides nor raises.
         If Not e.Error Is Nothing Then
             Me.Hide()
+            RaiseEvent DowloadFailed(e.Error)
         Else
             If Not e.Cancelled Then
                 RaiseEvent DowloadCompleted()
