@@ -402,7 +402,7 @@ Public Class albevan_FileProperties
         Resources
         Meeting_status
         Free_busy_status
-        To_1tal_size
+        Total_size
         Account_name
         ''' <summary>
         ''' Task_status (52) has no member in PROPERTIES_VISTA_CONSTANTS. From here every shared
@@ -511,7 +511,7 @@ Public Class albevan_FileProperties
         Document_ID
         Pages
         Slides
-        To_1tal_editing_time
+        Total_editing_time
         Word_count
         Due_date
         End_date
@@ -573,9 +573,9 @@ Public Class albevan_FileProperties
         Sender_address
         Sender_name
         Store
-        To_1_addresses
-        To_1_do_title
-        To_1
+        To_addresses
+        To_do_title
+        [To]
         Mileage
         Album_artist
         Album_ID
@@ -710,7 +710,7 @@ Public Class albevan_FileProperties
     Public Resources As String
     Public Meeting_status As String
     Public Free_busy_status As String
-    Public To_1tal_size As String
+    Public Total_size As String
     Public Account_name As String
     Public Task_status As String
     Public Computer As String
@@ -810,7 +810,7 @@ Public Class albevan_FileProperties
     Public Document_ID As String
     Public Pages As String
     Public Slides As String
-    Public To_1tal_editing_time As String
+    Public Total_editing_time As String
     Public Word_count As String
     Public Due_date As String
     Public End_date As String
@@ -872,9 +872,9 @@ Public Class albevan_FileProperties
     Public Sender_address As String
     Public Sender_name As String
     Public Store As String
-    Public To_1_addresses As String
-    Public To_1_do_title As String
-    Public To_1 As String
+    Public To_addresses As String
+    Public To_do_title As String
+    Public [To] As String
     Public Mileage As String
     Public Album_artist As String
     Public Album_ID As String
