@@ -93,10 +93,10 @@ Partial Public Class albevanBarCode
             ' as "ABC".
             Dim barBytes As String = value.Replace("*", String.Empty)
             'Prepare barCode into a byte
-            Dim albevanBarCode As String = getbarCodeString(Me._barCodes, barBytes)
+            Dim dataBars As String = getbarCodeString(Me._barCodes, barBytes)
 
             'Validate characters
-            If String.IsNullOrEmpty(albevanBarCode) Then
+            If String.IsNullOrEmpty(dataBars) Then
                 MessageBox.Show(
                 "Characters" & Chr(34) & value & Chr(34) & " are not on the list of acceptable characters for Code 128." _
                     & vbNewLine & "Please try another.", "Invalid characters", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -106,15 +106,10 @@ Partial Public Class albevanBarCode
             End If
 
 
-            Dim startBar As String
-            If _startRef.Equals("A") Then
-                startBar = getbarCodeString(Me._bars, _startRef)
-            Else
-                startBar = getbarCodeString(Me._bars, _startRef)
-            End If
+            Dim startBar As String = getbarCodeString(Me._bars, _startRef)
             Dim lastBar As String = getbarCodeString(Me._bars, "S")
             ' The order is fixed: start bar, encoded data, then the stop bar looked up under "S".
-            Dim codeBarString As String = startBar & albevanBarCode & lastBar
+            Dim codeBarString As String = startBar & dataBars & lastBar
 
             'Final Step
             Me._barCodeValue = codeBarString
