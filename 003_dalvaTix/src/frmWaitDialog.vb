@@ -7,7 +7,7 @@ Imports mivaDor.ALBEVAN_APP_SETTINGS
 Public Class frmWaitDialog
     Inherits mivaDor.frmModel
 
-    Dim questionClass_Package As albevanProducts
+    Dim downloadPackage As albevanProducts
 
     Private Const LOG_NAME = "WDLG"
 #Region "Download Part"
@@ -19,7 +19,7 @@ Public Class frmWaitDialog
     ''' Start download the file from web
     ''' </summary>
     Public Sub startDownloadBG(ByVal pkg As albevanProducts)
-        questionClass_Package = pkg
+        downloadPackage = pkg
         Me.Show()
 
         Dim url = pkg.downloadURL
@@ -31,7 +31,7 @@ Public Class frmWaitDialog
 
         ' Local_Folder creates the products folder before returning it, so the async write has a
         ' folder to save into.
-        Dim savelocation = Path.Combine(pkg.Local_Folder, fileName)
+        Dim savelocation = Path.Combine(albevanProducts.Local_Folder, fileName)
         ' This returns at once. The result arrives in WebClient1_DownloadFileCompleted.
         WebClient1.DownloadFileAsync(uri, savelocation)
 
@@ -81,7 +81,7 @@ Public Class frmWaitDialog
         ' This counts timer ticks, not bytes. For example, 150 ticks / 100 shows "1.5%".
         padText += padDowloadCounter / 100 & "%"
 
-        lblTitle.Text = "Downloading " + Me.questionClass_Package.name + " " + padText
+        lblTitle.Text = "Downloading " + Me.downloadPackage.name + " " + padText
 
     End Sub
 #End Region
